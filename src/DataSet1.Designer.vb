@@ -671,8 +671,7 @@ Namespace DataSet1TableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve the Department table's data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.DataObjectAttribute(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class DepartmentTableAdapter
         Inherits Global.System.ComponentModel.Component
         
@@ -740,8 +739,7 @@ Namespace DataSet1TableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.Npgsql.NpgsqlParameter("SQLIDparam", Global.NpgsqlTypes.NpgsqlDbType.Smallint))
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overridable Function GetData() As DataSet1.DepartmentDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As DataSet1.DepartmentDataTable = New DataSet1.DepartmentDataTable()
@@ -749,8 +747,7 @@ Namespace DataSet1TableAdapters
             Return dataTable
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overridable Function GetDataByID(ByVal SQLIDparam As Short) As DataSet1.DepartmentDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(SQLIDparam,Short)
