@@ -25,8 +25,9 @@ Module Program
     ''' <summary>Each group, outermost first, splits the rows by its groupings in order of first appearance.</summary>
     Private Sub PrintGroups(level As Integer, rows As IEnumerable(Of DataRow))
         If level = report.Groups.Count Then
+            Dim detail = report.Items.OfType(Of DetailSection)().Single()
             For Each row In rows
-                PrintSection(report.Items.OfType(Of DetailSection)().Single(), row)
+                PrintSection(detail, row)
             Next
             Return
         End If
