@@ -750,7 +750,7 @@ Namespace DataSet1TableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overridable Function GetDataByID(ByVal SQLIDparam As Short) As DataSet1.DepartmentDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(SQLIDparam,Short)
+            Me.Adapter.SelectCommand.Parameters(0).Value = SQLIDparam
             Dim dataTable As DataSet1.DepartmentDataTable = New DataSet1.DepartmentDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
